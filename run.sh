@@ -5,9 +5,10 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 
-if ! command -v mono >/dev/null || ! command -v xvfb-run >/dev/null || ! command -v xauth >/dev/null; then
+if ! command -v mono >/dev/null || ! command -v xvfb-run >/dev/null || ! command -v xauth >/dev/null ||
+    ! command -v sqlite3 >/dev/null; then
     apt-get update
-    DEBIAN_FRONTEND=noninteractive apt-get install -y mono-complete xvfb xauth
+    DEBIAN_FRONTEND=noninteractive apt-get install -y mono-complete xvfb xauth sqlite3
 fi
 
 on_display() {
@@ -27,6 +28,9 @@ test)
     exit $status ;;
 start)
     dotnet build src/GalveNor.vbproj -c Release
+    # The levels database that App.config names, made from the schema when it is missing
+    db=src/bin/Release/net48/Leveltks.db
+    [ -f "$db" ] || sqlite3 "$db" < src/Niveles.sql
     on_display mono src/bin/Release/net48/GalveNor.exe ;;
 *)
     echo "usage: bash run.sh test|start" >&2

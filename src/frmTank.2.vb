@@ -63,6 +63,13 @@ Partial Public Class frmTank
     Friend WithEvents TextBox47 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox46 As System.Windows.Forms.TextBox
 
+    Private Sub frmTank_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        conexion = New OleDbConnection(My.Settings.BDALMConnectionString)
+        dA = New OleDbDataAdapter("SELECT * FROM Niveles", conexion)
+        du = New DataTable
+        dw = New DataSet
+    End Sub
+
     ''' <summary>
     ''' Accepts digits and one decimal point with at most two digits after it; control keys such as
     ''' Backspace always pass. For example, typing 4 after "12.3" gives "12.34", and any further
@@ -299,8 +306,8 @@ Partial Public Class frmTank
         ' still open.
         conexion.Open()
 
-        ' A DataTable can belong to only one DataSet, so du must not already be in a DataSet here
-        ' or Add throws.
+        ' A DataTable can belong to only one DataSet, so du is a fresh table here, made by Load or
+        ' by the save before.
         dw.Tables.Add(du)
         ' Fill builds the table's columns from the adapter's query, so the column names used below
         ' must match that query exactly.
@@ -336,6 +343,7 @@ Partial Public Class frmTank
 
         Try
             dA.Update(du)
+            du = New DataTable
             conexion.Close()
             MsgBox("Base de datos actualizados")
         Finally
