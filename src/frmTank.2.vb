@@ -70,6 +70,11 @@ Partial Public Class frmTank
         dw = New DataSet
     End Sub
 
+    Private Sub ListBoxControl1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBoxControl1.SelectedIndexChanged
+        ' Each entry is named after its tab control, which comes to the front.
+        Me.Controls("XTC" & ListBoxControl1.SelectedItem).BringToFront()
+    End Sub
+
     ''' <summary>
     ''' Accepts digits and one decimal point with at most two digits after it; control keys such as
     ''' Backspace always pass. For example, typing 4 after "12.3" gives "12.34", and any further

@@ -1307,6 +1307,7 @@ Partial Class frmTank
         Me.ListBoxControl1.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.Simple
         Me.ListBoxControl1.HighlightedItemStyle = DevExpress.XtraEditors.HighlightStyle.[Default]
         Me.ListBoxControl1.HotTrackSelectMode = DevExpress.XtraEditors.HotTrackSelectMode.SelectItemOnHotTrack
+        Me.ListBoxControl1.Items.AddRange(New Object() {"Level", "Temperature", "Inventario"})
         Me.ListBoxControl1.Location = New System.Drawing.Point(12, 67)
         Me.ListBoxControl1.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Skin
         Me.ListBoxControl1.Name = "ListBoxControl1"

@@ -73,4 +73,13 @@ Public Class FormTests
         Assert.Equal({"12.5", "7"}, {form.TextBox1.Text, form.TextBox45.Text})
     End Sub
 
+    <Fact>
+    Public Sub Choosing_a_pane_in_the_list_brings_its_tab_control_to_the_front()
+        Assert.Equal({"Level", "Temperature", "Inventario"}, form.ListBoxControl1.Items.Cast(Of String)())
+        For Each entry In {"Temperature", "Inventario", "Level"}
+            form.ListBoxControl1.SelectedItem = entry
+            Assert.Equal("XTC" & entry, form.GetChildAtPoint(New Point(300, 200)).Name)
+        Next
+    End Sub
+
 End Class
