@@ -308,51 +308,58 @@ Partial Public Class frmTank
         End Try
 
         ' Opened again for the adapter; Fill and Update leave a connection that was already open
-        ' still open.
+        ' still open, so the Finally below closes it, whether or not the save goes through.
         conexion.Open()
 
-        ' A DataTable can belong to only one DataSet, so du is a fresh table here, made by Load or
-        ' by the save before.
-        dw.Tables.Add(du)
-        ' Fill builds the table's columns from the adapter's query, so the column names used below
-        ' must match that query exactly.
-        dA.Fill(du)
-
-        Dim dr As DataRow
-        dr = du.NewRow
-
-        With dr
-            ' Each value is assigned as text and converted to the column type that Fill loaded;
-            ' text the type cannot parse throws here.
-            .Item("Dia") = DateEdit1.Text
-            ' Only TextBox1 to TextBox9 are stored, under columns V-150A to V-150I.
-            .Item("V-150A") = TextBox1.Text
-            .Item("V-150B") = TextBox2.Text
-            .Item("V-150C") = TextBox3.Text
-            .Item("V-150D") = TextBox4.Text
-            .Item("V-150E") = TextBox5.Text
-            .Item("V-150F") = TextBox6.Text
-            .Item("V-150G") = TextBox7.Text
-            .Item("V-150H") = TextBox8.Text
-            .Item("V-150I") = TextBox9.Text
-
-        End With
-
-        ' Update inserts only rows in the Added state, so rows loaded by Fill are not written
-        ' again.
-        du.Rows.Add(dr)
-
-        ' The builder generates the INSERT from the adapter's SELECT and must exist before Update
-        ' runs.
-        Dim cb As New OleDbCommandBuilder(dA)
-
         Try
-            dA.Update(du)
+            ' A DataTable can belong to only one DataSet, so du is a fresh table here, made by Load or
+            ' by the save before.
+            dw.Tables.Add(du)
+            ' Fill builds the table's columns from the adapter's query, so the column names used below
+            ' must match that query exactly.
+            dA.Fill(du)
+
+            Dim dr As DataRow
+            dr = du.NewRow
+
+            With dr
+                ' Each value is assigned as text and converted to the column type that Fill loaded;
+                ' text the type cannot parse throws here.
+                .Item("Dia") = DateEdit1.Text
+                ' Only TextBox1 to TextBox9 are stored, under columns V-150A to V-150I.
+                .Item("V-150A") = TextBox1.Text
+                .Item("V-150B") = TextBox2.Text
+                .Item("V-150C") = TextBox3.Text
+                .Item("V-150D") = TextBox4.Text
+                .Item("V-150E") = TextBox5.Text
+                .Item("V-150F") = TextBox6.Text
+                .Item("V-150G") = TextBox7.Text
+                .Item("V-150H") = TextBox8.Text
+                .Item("V-150I") = TextBox9.Text
+
+            End With
+
+            ' Update inserts only rows in the Added state, so rows loaded by Fill are not written
+            ' again.
+            du.Rows.Add(dr)
+
+            ' The builder generates the INSERT from the adapter's SELECT and must exist before Update
+            ' runs.
+            Dim cb As New OleDbCommandBuilder(dA)
+
+            Try
+                dA.Update(du)
+                conexion.Close()
+                MsgBox("Base de datos actualizados")
+            Finally
+                If cb IsNot Nothing Then CType(cb, IDisposable).Dispose()
+            End Try
+        Catch ex As Exception
+            ' Text that a column can't take, or a failed Update, is shown and the form stays open.
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
+        Finally
             du = New DataTable
             conexion.Close()
-            MsgBox("Base de datos actualizados")
-        Finally
-            If cb IsNot Nothing Then CType(cb, IDisposable).Dispose()
         End Try
 
     End Sub

@@ -61,6 +61,19 @@ Public Class SaveTests
     End Sub
 
     <Fact>
+    Public Sub Save_with_a_level_left_empty_says_so_keeps_the_form_and_saves_once_it_is_filled()
+        form.DateEdit1.Text = "2026-12-15"
+        EnterLevels("10.5", "20", "30.25", "40", "50", "60", "70", "80", "")
+        Dim messages = Answering(AddressOf form.btnGuardar.PerformClick, "OK", "OK")
+        Assert.Equal("successful connection", messages(0))
+        Assert.Contains("V-150I", messages(1))
+        Assert.False(form.IsDisposed)
+        form.TextBox9.Text = "90.99"
+        Assert.Equal({"successful connection", "Base de datos actualizados"}, Answering(AddressOf form.btnGuardar.PerformClick, "OK", "OK"))
+        Assert.Equal({"2026-12-15 10.5 20 30.25 40 50 60 70 80 90.99"}, Rows())
+    End Sub
+
+    <Fact>
     Public Sub Save_without_the_database_file_says_so_and_closes_the_form()
         File.Delete(database)
         form.DateEdit1.Text = "2026-12-15"
