@@ -78,7 +78,8 @@ Partial Public Class frmTank
     ''' <summary>
     ''' Accepts digits and one decimal point with at most two digits after it; control keys such as
     ''' Backspace always pass. For example, typing 4 after "12.3" gives "12.34", and any further
-    ''' digit or point is then rejected.
+    ''' digit or point at its end is then rejected; a digit before the point or over a selection
+    ''' still goes in.
     ''' </summary>
     Private Sub TextBox45_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox45.KeyPress
         If Not Char.IsControl(e.KeyChar) Then
@@ -86,7 +87,7 @@ Partial Public Class frmTank
                 ' Taking index 1 of the split works only because Contains has already found a
                 ' point.
                 If TextBox45.Text.Contains(".") Then
-                    If TextBox45.Text.Split("."c)(1).Length < 2 Then
+                    If TextBox45.Text.Split("."c)(1).Length < 2 Or TextBox45.SelectionStart <= TextBox45.Text.IndexOf(".") Or TextBox45.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -108,7 +109,7 @@ Partial Public Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox46.Text.Contains(".") Then
-                    If TextBox46.Text.Split("."c)(1).Length < 2 Then
+                    If TextBox46.Text.Split("."c)(1).Length < 2 Or TextBox46.SelectionStart <= TextBox46.Text.IndexOf(".") Or TextBox46.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -126,7 +127,7 @@ Partial Public Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox47.Text.Contains(".") Then
-                    If TextBox47.Text.Split("."c)(1).Length < 2 Then
+                    If TextBox47.Text.Split("."c)(1).Length < 2 Or TextBox47.SelectionStart <= TextBox47.Text.IndexOf(".") Or TextBox47.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -144,7 +145,7 @@ Partial Public Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox48.Text.Contains(".") Then
-                    If TextBox48.Text.Split("."c)(1).Length < 2 Then
+                    If TextBox48.Text.Split("."c)(1).Length < 2 Or TextBox48.SelectionStart <= TextBox48.Text.IndexOf(".") Or TextBox48.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -162,7 +163,7 @@ Partial Public Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox49.Text.Contains(".") Then
-                    If TextBox49.Text.Split("."c)(1).Length < 2 Then
+                    If TextBox49.Text.Split("."c)(1).Length < 2 Or TextBox49.SelectionStart <= TextBox49.Text.IndexOf(".") Or TextBox49.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -180,7 +181,7 @@ Partial Public Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox50.Text.Contains(".") Then
-                    If TextBox50.Text.Split("."c)(1).Length < 2 Then
+                    If TextBox50.Text.Split("."c)(1).Length < 2 Or TextBox50.SelectionStart <= TextBox50.Text.IndexOf(".") Or TextBox50.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -198,7 +199,7 @@ Partial Public Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox51.Text.Contains(".") Then
-                    If TextBox51.Text.Split("."c)(1).Length < 2 Then
+                    If TextBox51.Text.Split("."c)(1).Length < 2 Or TextBox51.SelectionStart <= TextBox51.Text.IndexOf(".") Or TextBox51.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If

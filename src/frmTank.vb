@@ -21,17 +21,19 @@ Partial Class frmTank
                 If TextBox3.Text.Contains(".") Then
                     ' Element 1 of the split is the text after the point. A second period is never
                     ' accepted by typing, so this element holds the decimal part. "12.3" gives
-                    ' "3", length 1, so one more digit is allowed. "12." gives "", length 0.
-                    If TextBox3.Text.Split(".")(1).Length < 2 Then
-                        ' Below two decimals only digits may follow, so a second period is refused
+                    ' "3", length 1, so one more digit is allowed. "12." gives "", length 0. A
+                    ' digit typed before the point, or over a selection, adds no decimal.
+                    If TextBox3.Text.Split(".")(1).Length < 2 Or TextBox3.SelectionStart <= TextBox3.Text.IndexOf(".") Or TextBox3.SelectionLength > 0 Then
+                        ' Here only digits may follow, so a second period is refused
                         ' here. For example, "12.3" accepts "4" to become "12.34" but does not
                         ' accept ".".
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
                     Else
-                        ' Two decimals are already present, so every digit and period is refused.
-                        ' "12.34" stays as it is until backspace removes a character.
+                        ' Two decimals are already present and the key would go after them, so
+                        ' every digit and period is refused. "12.34" stays as it is when typed at
+                        ' its end.
                         e.Handled = True
                     End If
                 End If
@@ -51,7 +53,7 @@ Partial Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox4.Text.Contains(".") Then
-                    If TextBox4.Text.Split(".")(1).Length < 2 Then
+                    If TextBox4.Text.Split(".")(1).Length < 2 Or TextBox4.SelectionStart <= TextBox4.Text.IndexOf(".") Or TextBox4.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -73,7 +75,7 @@ Partial Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox5.Text.Contains(".") Then
-                    If TextBox5.Text.Split(".")(1).Length < 2 Then
+                    If TextBox5.Text.Split(".")(1).Length < 2 Or TextBox5.SelectionStart <= TextBox5.Text.IndexOf(".") Or TextBox5.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -95,7 +97,7 @@ Partial Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox6.Text.Contains(".") Then
-                    If TextBox6.Text.Split(".")(1).Length < 2 Then
+                    If TextBox6.Text.Split(".")(1).Length < 2 Or TextBox6.SelectionStart <= TextBox6.Text.IndexOf(".") Or TextBox6.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -117,7 +119,7 @@ Partial Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox7.Text.Contains(".") Then
-                    If TextBox7.Text.Split(".")(1).Length < 2 Then
+                    If TextBox7.Text.Split(".")(1).Length < 2 Or TextBox7.SelectionStart <= TextBox7.Text.IndexOf(".") Or TextBox7.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -139,7 +141,7 @@ Partial Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox8.Text.Contains(".") Then
-                    If TextBox8.Text.Split(".")(1).Length < 2 Then
+                    If TextBox8.Text.Split(".")(1).Length < 2 Or TextBox8.SelectionStart <= TextBox8.Text.IndexOf(".") Or TextBox8.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -161,7 +163,7 @@ Partial Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox9.Text.Contains(".") Then
-                    If TextBox9.Text.Split(".")(1).Length < 2 Then
+                    If TextBox9.Text.Split(".")(1).Length < 2 Or TextBox9.SelectionStart <= TextBox9.Text.IndexOf(".") Or TextBox9.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -183,7 +185,7 @@ Partial Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox10.Text.Contains(".") Then
-                    If TextBox10.Text.Split(".")(1).Length < 2 Then
+                    If TextBox10.Text.Split(".")(1).Length < 2 Or TextBox10.SelectionStart <= TextBox10.Text.IndexOf(".") Or TextBox10.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -205,7 +207,7 @@ Partial Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox11.Text.Contains(".") Then
-                    If TextBox11.Text.Split(".")(1).Length < 2 Then
+                    If TextBox11.Text.Split(".")(1).Length < 2 Or TextBox11.SelectionStart <= TextBox11.Text.IndexOf(".") Or TextBox11.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -227,7 +229,7 @@ Partial Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox12.Text.Contains(".") Then
-                    If TextBox12.Text.Split(".")(1).Length < 2 Then
+                    If TextBox12.Text.Split(".")(1).Length < 2 Or TextBox12.SelectionStart <= TextBox12.Text.IndexOf(".") Or TextBox12.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -249,7 +251,7 @@ Partial Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox13.Text.Contains(".") Then
-                    If TextBox13.Text.Split(".")(1).Length < 2 Then
+                    If TextBox13.Text.Split(".")(1).Length < 2 Or TextBox13.SelectionStart <= TextBox13.Text.IndexOf(".") Or TextBox13.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -271,7 +273,7 @@ Partial Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox14.Text.Contains(".") Then
-                    If TextBox14.Text.Split(".")(1).Length < 2 Then
+                    If TextBox14.Text.Split(".")(1).Length < 2 Or TextBox14.SelectionStart <= TextBox14.Text.IndexOf(".") Or TextBox14.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -293,7 +295,7 @@ Partial Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox15.Text.Contains(".") Then
-                    If TextBox15.Text.Split(".")(1).Length < 2 Then
+                    If TextBox15.Text.Split(".")(1).Length < 2 Or TextBox15.SelectionStart <= TextBox15.Text.IndexOf(".") Or TextBox15.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -315,7 +317,7 @@ Partial Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox16.Text.Contains(".") Then
-                    If TextBox16.Text.Split(".")(1).Length < 2 Then
+                    If TextBox16.Text.Split(".")(1).Length < 2 Or TextBox16.SelectionStart <= TextBox16.Text.IndexOf(".") Or TextBox16.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -337,7 +339,7 @@ Partial Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox17.Text.Contains(".") Then
-                    If TextBox17.Text.Split(".")(1).Length < 2 Then
+                    If TextBox17.Text.Split(".")(1).Length < 2 Or TextBox17.SelectionStart <= TextBox17.Text.IndexOf(".") Or TextBox17.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -359,7 +361,7 @@ Partial Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox19.Text.Contains(".") Then
-                    If TextBox19.Text.Split(".")(1).Length < 2 Then
+                    If TextBox19.Text.Split(".")(1).Length < 2 Or TextBox19.SelectionStart <= TextBox19.Text.IndexOf(".") Or TextBox19.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -381,7 +383,7 @@ Partial Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox20.Text.Contains(".") Then
-                    If TextBox20.Text.Split(".")(1).Length < 2 Then
+                    If TextBox20.Text.Split(".")(1).Length < 2 Or TextBox20.SelectionStart <= TextBox20.Text.IndexOf(".") Or TextBox20.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -403,7 +405,7 @@ Partial Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox21.Text.Contains(".") Then
-                    If TextBox21.Text.Split(".")(1).Length < 2 Then
+                    If TextBox21.Text.Split(".")(1).Length < 2 Or TextBox21.SelectionStart <= TextBox21.Text.IndexOf(".") Or TextBox21.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -425,7 +427,7 @@ Partial Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox22.Text.Contains(".") Then
-                    If TextBox22.Text.Split(".")(1).Length < 2 Then
+                    If TextBox22.Text.Split(".")(1).Length < 2 Or TextBox22.SelectionStart <= TextBox22.Text.IndexOf(".") Or TextBox22.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -447,7 +449,7 @@ Partial Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox23.Text.Contains(".") Then
-                    If TextBox23.Text.Split(".")(1).Length < 2 Then
+                    If TextBox23.Text.Split(".")(1).Length < 2 Or TextBox23.SelectionStart <= TextBox23.Text.IndexOf(".") Or TextBox23.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -469,7 +471,7 @@ Partial Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox24.Text.Contains(".") Then
-                    If TextBox24.Text.Split(".")(1).Length < 2 Then
+                    If TextBox24.Text.Split(".")(1).Length < 2 Or TextBox24.SelectionStart <= TextBox24.Text.IndexOf(".") Or TextBox24.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -491,7 +493,7 @@ Partial Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox25.Text.Contains(".") Then
-                    If TextBox25.Text.Split(".")(1).Length < 2 Then
+                    If TextBox25.Text.Split(".")(1).Length < 2 Or TextBox25.SelectionStart <= TextBox25.Text.IndexOf(".") Or TextBox25.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -513,7 +515,7 @@ Partial Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox26.Text.Contains(".") Then
-                    If TextBox26.Text.Split(".")(1).Length < 2 Then
+                    If TextBox26.Text.Split(".")(1).Length < 2 Or TextBox26.SelectionStart <= TextBox26.Text.IndexOf(".") Or TextBox26.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -535,7 +537,7 @@ Partial Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox27.Text.Contains(".") Then
-                    If TextBox27.Text.Split(".")(1).Length < 2 Then
+                    If TextBox27.Text.Split(".")(1).Length < 2 Or TextBox27.SelectionStart <= TextBox27.Text.IndexOf(".") Or TextBox27.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -557,7 +559,7 @@ Partial Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox28.Text.Contains(".") Then
-                    If TextBox28.Text.Split(".")(1).Length < 2 Then
+                    If TextBox28.Text.Split(".")(1).Length < 2 Or TextBox28.SelectionStart <= TextBox28.Text.IndexOf(".") Or TextBox28.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -579,7 +581,7 @@ Partial Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox29.Text.Contains(".") Then
-                    If TextBox29.Text.Split(".")(1).Length < 2 Then
+                    If TextBox29.Text.Split(".")(1).Length < 2 Or TextBox29.SelectionStart <= TextBox29.Text.IndexOf(".") Or TextBox29.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -601,7 +603,7 @@ Partial Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox30.Text.Contains(".") Then
-                    If TextBox30.Text.Split(".")(1).Length < 2 Then
+                    If TextBox30.Text.Split(".")(1).Length < 2 Or TextBox30.SelectionStart <= TextBox30.Text.IndexOf(".") Or TextBox30.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -623,7 +625,7 @@ Partial Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox31.Text.Contains(".") Then
-                    If TextBox31.Text.Split(".")(1).Length < 2 Then
+                    If TextBox31.Text.Split(".")(1).Length < 2 Or TextBox31.SelectionStart <= TextBox31.Text.IndexOf(".") Or TextBox31.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -645,7 +647,7 @@ Partial Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox32.Text.Contains(".") Then
-                    If TextBox32.Text.Split(".")(1).Length < 2 Then
+                    If TextBox32.Text.Split(".")(1).Length < 2 Or TextBox32.SelectionStart <= TextBox32.Text.IndexOf(".") Or TextBox32.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -667,7 +669,7 @@ Partial Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox33.Text.Contains(".") Then
-                    If TextBox33.Text.Split(".")(1).Length < 2 Then
+                    If TextBox33.Text.Split(".")(1).Length < 2 Or TextBox33.SelectionStart <= TextBox33.Text.IndexOf(".") Or TextBox33.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -689,7 +691,7 @@ Partial Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox34.Text.Contains(".") Then
-                    If TextBox34.Text.Split(".")(1).Length < 2 Then
+                    If TextBox34.Text.Split(".")(1).Length < 2 Or TextBox34.SelectionStart <= TextBox34.Text.IndexOf(".") Or TextBox34.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -711,7 +713,7 @@ Partial Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox35.Text.Contains(".") Then
-                    If TextBox35.Text.Split(".")(1).Length < 2 Then
+                    If TextBox35.Text.Split(".")(1).Length < 2 Or TextBox35.SelectionStart <= TextBox35.Text.IndexOf(".") Or TextBox35.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -733,7 +735,7 @@ Partial Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox36.Text.Contains(".") Then
-                    If TextBox36.Text.Split(".")(1).Length < 2 Then
+                    If TextBox36.Text.Split(".")(1).Length < 2 Or TextBox36.SelectionStart <= TextBox36.Text.IndexOf(".") Or TextBox36.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -755,7 +757,7 @@ Partial Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox37.Text.Contains(".") Then
-                    If TextBox37.Text.Split(".")(1).Length < 2 Then
+                    If TextBox37.Text.Split(".")(1).Length < 2 Or TextBox37.SelectionStart <= TextBox37.Text.IndexOf(".") Or TextBox37.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -777,7 +779,7 @@ Partial Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox38.Text.Contains(".") Then
-                    If TextBox38.Text.Split(".")(1).Length < 2 Then
+                    If TextBox38.Text.Split(".")(1).Length < 2 Or TextBox38.SelectionStart <= TextBox38.Text.IndexOf(".") Or TextBox38.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -799,7 +801,7 @@ Partial Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox39.Text.Contains(".") Then
-                    If TextBox39.Text.Split(".")(1).Length < 2 Then
+                    If TextBox39.Text.Split(".")(1).Length < 2 Or TextBox39.SelectionStart <= TextBox39.Text.IndexOf(".") Or TextBox39.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -821,7 +823,7 @@ Partial Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox40.Text.Contains(".") Then
-                    If TextBox40.Text.Split(".")(1).Length < 2 Then
+                    If TextBox40.Text.Split(".")(1).Length < 2 Or TextBox40.SelectionStart <= TextBox40.Text.IndexOf(".") Or TextBox40.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -843,7 +845,7 @@ Partial Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox41.Text.Contains(".") Then
-                    If TextBox41.Text.Split(".")(1).Length < 2 Then
+                    If TextBox41.Text.Split(".")(1).Length < 2 Or TextBox41.SelectionStart <= TextBox41.Text.IndexOf(".") Or TextBox41.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -865,7 +867,7 @@ Partial Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox42.Text.Contains(".") Then
-                    If TextBox42.Text.Split(".")(1).Length < 2 Then
+                    If TextBox42.Text.Split(".")(1).Length < 2 Or TextBox42.SelectionStart <= TextBox42.Text.IndexOf(".") Or TextBox42.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -887,7 +889,7 @@ Partial Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox43.Text.Contains(".") Then
-                    If TextBox43.Text.Split(".")(1).Length < 2 Then
+                    If TextBox43.Text.Split(".")(1).Length < 2 Or TextBox43.SelectionStart <= TextBox43.Text.IndexOf(".") Or TextBox43.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If
@@ -909,7 +911,7 @@ Partial Class frmTank
         If Not Char.IsControl(e.KeyChar) Then
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Then
                 If TextBox44.Text.Contains(".") Then
-                    If TextBox44.Text.Split(".")(1).Length < 2 Then
+                    If TextBox44.Text.Split(".")(1).Length < 2 Or TextBox44.SelectionStart <= TextBox44.Text.IndexOf(".") Or TextBox44.SelectionLength > 0 Then
                         If Not Char.IsDigit(e.KeyChar) Then
                             e.Handled = True
                         End If

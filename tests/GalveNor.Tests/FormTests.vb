@@ -17,7 +17,8 @@ Public Class FormTests
 
     ''' <summary>
     ''' Types the keys into the box as the user would: each goes through the box's KeyPress, and
-    ''' a key that no handler refuses is added to the text (Backspace removes the last character).
+    ''' a key that no handler refuses is added to the text (Backspace removes the last character),
+    ''' and the caret stays at its end.
     ''' </summary>
     Private Shared Sub Type(box As TextBox, keys As String)
         Dim onKeyPress = GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance)
@@ -26,6 +27,7 @@ Public Class FormTests
             onKeyPress.Invoke(box, {e})
             If e.Handled Then Continue For
             box.Text = If(key = ControlChars.Back, box.Text.Remove(box.Text.Length - 1), box.Text & key)
+            box.SelectionStart = box.Text.Length
         Next
     End Sub
 
