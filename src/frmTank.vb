@@ -7,8 +7,8 @@ Partial Public Class frmTank
     'establecer una conexion a la BD
     Dim conexion As OleDbConnection
 
-    Dim du As DataTable
-    Dim dw As DataSet
+    Dim dt As DataTable
+    Dim ds As DataSet
     Dim dA As OleDbDataAdapter
 
     Friend WithEvents DateEdit1 As DevExpress.XtraEditors.DateEdit
@@ -66,8 +66,8 @@ Partial Public Class frmTank
     Private Sub frmTank_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         conexion = New OleDbConnection(My.Settings.BDALMConnectionString)
         dA = New OleDbDataAdapter("SELECT * FROM Niveles", conexion)
-        du = New DataTable
-        dw = New DataSet
+        dt = New DataTable
+        ds = New DataSet
     End Sub
 
     Private Sub ListBoxControl1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBoxControl1.SelectedIndexChanged
@@ -313,15 +313,15 @@ Partial Public Class frmTank
         conexion.Open()
 
         Try
-            ' A DataTable can belong to only one DataSet, so du is a fresh table here, made by Load or
+            ' A DataTable can belong to only one DataSet, so dt is a fresh table here, made by Load or
             ' by the save before.
-            dw.Tables.Add(du)
+            ds.Tables.Add(dt)
             ' Fill builds the table's columns from the adapter's query, so the column names used below
             ' must match that query exactly.
-            dA.Fill(du)
+            dA.Fill(dt)
 
             Dim dr As DataRow
-            dr = du.NewRow
+            dr = dt.NewRow
 
             With dr
                 ' Each value is assigned as text and converted to the column type that Fill loaded;
@@ -342,14 +342,14 @@ Partial Public Class frmTank
 
             ' Update inserts only rows in the Added state, so rows loaded by Fill are not written
             ' again.
-            du.Rows.Add(dr)
+            dt.Rows.Add(dr)
 
             ' The builder generates the INSERT from the adapter's SELECT and must exist before Update
             ' runs.
             Dim cb As New OleDbCommandBuilder(dA)
 
             Try
-                dA.Update(du)
+                dA.Update(dt)
                 conexion.Close()
                 MsgBox("Base de datos actualizados")
             Finally
@@ -359,7 +359,7 @@ Partial Public Class frmTank
             ' Text that a column can't take, or a failed Update, is shown and the form stays open.
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
         Finally
-            du = New DataTable
+            dt = New DataTable
             conexion.Close()
         End Try
 
