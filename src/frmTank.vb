@@ -346,15 +346,11 @@ Partial Public Class frmTank
 
             ' The builder generates the INSERT from the adapter's SELECT and must exist before Update
             ' runs.
-            Dim cb As New OleDbCommandBuilder(dA)
-
-            Try
+            Using cb As New OleDbCommandBuilder(dA)
                 dA.Update(dt)
                 conexion.Close()
                 MsgBox("Base de datos actualizados")
-            Finally
-                If cb IsNot Nothing Then CType(cb, IDisposable).Dispose()
-            End Try
+            End Using
         Catch ex As Exception
             ' Text that a column can't take, or a failed Update, is shown and the form stays open.
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
